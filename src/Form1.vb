@@ -119,7 +119,10 @@ Public Class Form1
     End Sub
 
     Sub btTCPSetup(ByRef btIPaddress)
-        clientSocket.Connect(btIPaddress, 23)
+        Try
+            clientSocket.Connect(btIPaddress, 23)
+        Catch ex As Exception                                                                   'No switch answered: btConnect reports it, as clientSocket is not Connected
+        End Try
     End Sub
 
     Sub logonSecurity()
@@ -158,7 +161,7 @@ Public Class Form1
             logonTest = 2
             chkInvalidLogon(logonTest)
         End If
-        If Not (rtnData.Contains(userPassRsq)) And userPasscntr = 1 Then
+        If Not (rtnData.Contains(userPassRsq)) And userPasscntr = 1 And userPassInd <> "B" Then
             userPassInd = "G"
         End If
     End Sub
@@ -427,14 +430,14 @@ Public Class Form1
             End
         End If
         Try
-            serverStream.Read(inStream, 0, CInt(clientSocket.ReceiveBufferSize))
+            serverStream.Read(inStream, 0, inStream.Length)
         Catch ex As Exception
             sndData = prevSndData
             SendRequest(prevSndData)
             Exit Sub
         End Try
         Dim returndata As String = System.Text.Encoding.ASCII.GetString(inStream, offset, _
-                                                                 clientSocket.ReceiveBufferSize)            'Get the returned value form clientSocket. Note cant get the value from outstream.
+                                                                 inStream.Length - offset)            'Get the returned value form clientSocket. Note cant get the value from outstream.
         msg("Data from Server : " + vbCrLf + returndata)                                                    'display the data on the MaintModeBox
         btData = ""
         sndData = ""
