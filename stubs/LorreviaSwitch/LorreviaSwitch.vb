@@ -21,7 +21,6 @@ Public Class LorreviaSwitch
 
     Public Sub Start(ByVal address As String)
         listener = New TcpListener(IPAddress.Parse(address), 23)
-        listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
         listener.Start()
         Dim acceptThread As New Thread(AddressOf AcceptClients)
         acceptThread.IsBackground = True

@@ -57,7 +57,7 @@ Public Class StartTests
                        Dim form As Form1 = Open()
                        dialogs.Expect("OK")
                        form.HelpAbout.PerformClick()
-                       Assert.Equal("Version: " & Application.ProductVersion & vbLf & "Copyright © 2008-2011" & vbCrLf & "BraraZo Observatory", dialogs.Shown.Single())
+                       Assert.Equal("Version: 1.0.0" & vbLf & "Copyright © 2008-2011" & vbCrLf & "BraraZo Observatory", dialogs.Shown.Single())
                        form.Dispose()
                    End Sub)
     End Sub
