@@ -36,7 +36,7 @@ Friend Module Harness
         Return switch
     End Function
 
-    ' Runs the body on a new thread, as a program's UI thread, and throws what it threw.
+    ' Runs the body on a new thread, as a program's UI thread, and throws what it threw or that it hung.
     Sub OnUiThread(ByVal body As Action)
         Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
@@ -47,8 +47,9 @@ Friend Module Harness
                                  End Try
                              End Sub)
         ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
         ui.Start()
-        ui.Join()
+        If Not ui.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The program did not finish within two minutes.")
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
