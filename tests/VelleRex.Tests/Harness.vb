@@ -12,6 +12,7 @@ Imports VelleRex
 ' the switch stand-in when a test needs one, and answers the modal dialogs it opens.
 Friend Module Harness
     Public Const Admin As String = "admin:secret"
+    Public ReadOnly FirstDefaults As String() = {"127.0.0.1", "Rack A", "0", "0", "00000000"}
 
     ' A folder of its own as the current folder, holding btDefaults.xml when the fields are given.
     Sub InFreshFolder(ParamArray fields As String())

@@ -28,7 +28,7 @@ Public Class StartTests
     <Fact>
     Sub PreferencesAndSequenceSetupUpdateTheSavedDefaults()
         OnUiThread(Sub()
-                       InFreshFolder("127.0.0.1", "Rack A", "0", "0", "00000000")
+                       InFreshFolder(FirstDefaults)
                        Dim dialogs As New Dialogs()
                        Dim form As Form1 = Open()
                        dialogs.Expect("127.0.0.2", "Rack B", "1,5,2", "8,7", "OK")
@@ -52,7 +52,7 @@ Public Class StartTests
     <Fact>
     Sub AboutShowsVersionAndCopyright()
         OnUiThread(Sub()
-                       InFreshFolder("127.0.0.1", "Rack A", "0", "0", "00000000")
+                       InFreshFolder(FirstDefaults)
                        Dim dialogs As New Dialogs()
                        Dim form As Form1 = Open()
                        dialogs.Expect("OK")
@@ -64,7 +64,7 @@ Public Class StartTests
 
     <Fact>
     Sub ProgramStartsItsWindowWithNoSwitch()
-        InFreshFolder("127.0.0.1", "Rack A", "0", "0", "00000000")
+        InFreshFolder(FirstDefaults)
         Dim program As Diagnostics.Process = Diagnostics.Process.Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VelleRex.exe") & """")
         Assert.False(program.WaitForExit(5000))
         program.Kill()

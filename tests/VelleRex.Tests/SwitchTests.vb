@@ -7,7 +7,7 @@ Public Class SwitchTests
     Private switch As LorreviaSwitch.LorreviaSwitch
 
     Private Sub Connect(ByVal confirmation As Boolean, ByVal ParamArray defaults As String())
-        InFreshFolder(If(defaults.Length = 0, {"127.0.0.1", "Rack A", "0", "0", "00000000"}, defaults))
+        InFreshFolder(If(defaults.Length = 0, FirstDefaults, defaults))
         switch = StartSwitch(confirmation)
     End Sub
 
