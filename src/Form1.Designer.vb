@@ -1004,8 +1004,8 @@ Partial Class Form1
         Me.UpdateController1.ElevationType = Kjs.AppLife.Update.Controller.UpdateElevationType.Minimal
         Me.UpdateController1.PublicKeyToken = resources.GetString("UpdateController1.PublicKeyToken")
         Me.UpdateController1.UpdateLocation = "FTP://203.0.113.10/pub/downloads/Programs/Lorrevia Controller/updates"
-        Me.UpdateController1.UpdateLocationPassword = "YOUR_FTP_PASSWORD"
-        Me.UpdateController1.UpdateLocationUserName = "updateuser"
+        Me.UpdateController1.UpdateLocationPassword = Global.VelleRex.My.MySettings.Default.UpdateLocationPassword
+        Me.UpdateController1.UpdateLocationUserName = Global.VelleRex.My.MySettings.Default.UpdateLocationUserName
         Me.UpdateController1.UseHostAssemblyVersion = True
         '
         'UpdateNotifyIconDisplay1

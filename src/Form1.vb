@@ -19,7 +19,7 @@ Public Class Form1
     Dim outEnabled As String
     Dim outDisabled As String
     Dim sndData As String
-    Dim rtnData As String
+    Dim rtnData As String = ""                                                                  'Empty, not Nothing, until Lorrevia answers: a sequence run with no switch still reads it
     Dim outletData As String
     Dim plugNum As String
     Dim plugStatus As String
@@ -92,6 +92,7 @@ Public Class Form1
             PwrDnSeqDta.Text = pdSequence                                                       'update Form
         Else                                                                                    'clientSocket is not connected, must exit. cant go any farther.
             msg("Client unable to connect to Lorrevia")                                          'Formatting and displaying headers 
+            setCheckBoxState(ChkBoxState)                                                       'Keep the saved overrides, so File > Exit does not clear them
             Exit Sub                                                                            'Stop here. cant go any farther.
         End If
         intCon = 1                                                                              'Set Flag for First Password check
@@ -429,11 +430,14 @@ Public Class Form1
         If Not serverStream.CanRead And userNamecntr = 3 Then
             End
         End If
+        Dim inCount As Integer
         Try
-            serverStream.Read(inStream, 0, inStream.Length)
+            inCount = serverStream.Read(inStream, 0, inStream.Length)
+            While serverStream.DataAvailable And inCount < inStream.Length                                  'Take the rest of a reply that came in more than one chunk
+                inCount = inCount + serverStream.Read(inStream, inCount, inStream.Length - inCount)
+            End While
         Catch ex As Exception
-            sndData = prevSndData
-            SendRequest(prevSndData)
+            msg("Unable to read from Lorrevia : " + ex.Message)                                             'Not sent again: Lorrevia may already have carried the command out
             Exit Sub
         End Try
         Dim returndata As String = System.Text.Encoding.ASCII.GetString(inStream, offset, _
@@ -656,12 +660,16 @@ Public Class Form1
 
     'Toggles the selected Outlet from on to off, or off to on. 
     Sub ToggleOutlet(ByVal plugNum, ByVal plugStatus)
+        If Not clientSocket.Connected Then                                                      'No Lorrevia to send the command to
+            msg("Client unable to connect to Lorrevia")
+            Exit Sub
+        End If
         If YesToolStripMenuItem.CheckState = CheckState.Checked Then
             btuserValPrompt = "Please Verify the Outlet Toggle by entering a Y or N "
             UserValue = InputBox(btuserValPrompt, "Validate Outlet Toggle")
             userOutVerify = UserValue
         End If
-        If userOutVerify = "N" Or userOutVerify = "n" Then
+        If YesToolStripMenuItem.CheckState = CheckState.Checked And UCase(userOutVerify) <> "Y" Then    'Only a Y toggles: N, Cancel or anything else leaves the outlet as it is
             userOutVerify = Nothing
             Exit Sub
         End If
@@ -694,6 +702,7 @@ Public Class Form1
     'turn on Preferences Setup submenu to change Lorrevia defaults 
     Private Sub PrefSetupDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrefSetupDefaults.Click
         getUserDefaults(btIPaddress, btName)
+        If btIPaddress = "" Or btName = "" Then Exit Sub                                         'Cancel (an empty entry) keeps the saved defaults
         Dim x As Integer
         x = 0                                                                                   'Set as first parameter Element
         UpdateXMLData(btIPaddress, x)
@@ -830,6 +839,7 @@ Public Class Form1
     Private Sub SeqPwrUpSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeqPwrUpSetup.Click
         Dim a As Integer
         getPUpDefaults(puSequence)
+        If puSequence = "" Then Exit Sub                                                        'Cancel (an empty entry) keeps the saved sequence
         a = 2
         UpdateXMLData(puSequence, a)
     End Sub
@@ -865,6 +875,7 @@ Public Class Form1
     Private Sub SeqPwrDnSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeqPwrDnSetup.Click
         Dim a As Integer
         getPDnDefaults(pdSequence)
+        If pdSequence = "" Then Exit Sub                                                        'Cancel (an empty entry) keeps the saved sequence
         a = 3
         UpdateXMLData(pdSequence, a)
     End Sub

@@ -43,6 +43,22 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property UpdateLocationUserName() As String
+            Get
+                Return CType(Me("UpdateLocationUserName"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property UpdateLocationPassword() As String
+            Get
+                Return CType(Me("UpdateLocationPassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

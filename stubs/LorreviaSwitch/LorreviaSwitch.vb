@@ -15,6 +15,7 @@ Public Class LorreviaSwitch
     Public Users As New Dictionary(Of String, String)
     Public CommandConfirmation As Boolean = True
     Public OutletNames() As String = {"Server", "Router", "Switch", "Modem", "Storage", "Monitor", "Lamp", "Fan"}
+    Public HangUpOn As String ' a line answered by resetting the connection, as a failed link does (for tests)
     Private ReadOnly outletOn(7) As Boolean
     Private maxCurrent As Double
     Private listener As TcpListener
@@ -59,6 +60,11 @@ Public Class LorreviaSwitch
                 If count = 0 Then Exit Do
                 For Each c As Char In Encoding.ASCII.GetString(buffer, 0, count)
                     If c = vbCr Then
+                        If line.ToString().Trim().Equals(HangUpOn) Then
+                            client.Client.LingerState = New LingerOption(True, 0)
+                            client.Client.Close()
+                            Exit Do
+                        End If
                         Dim reply As String = Answer(line.ToString().Trim(), state, user, pending)
                         Dim bytes As Byte() = Encoding.ASCII.GetBytes(reply)
                         stream.Write(bytes, 0, bytes.Length)

@@ -68,7 +68,8 @@ Public Class SwitchTests
             Assert.Equal("On ", form.outStat2.Text)
             Assert.Equal("  0.5 Amps", form.RMSCurrent.Text)
             Assert.Contains("Turn outlet 2 on? (Y/N)>", form.MaintModeBox.Text)
-            dialogs.Expect("N")
+            dialogs.Expect("N", "")
+            Click(form.PictureBox2)
             Click(form.PictureBox2)
             Assert.True(dialogs.AllAnswered)
             form.CheckBox2.Checked = True
@@ -76,7 +77,7 @@ Public Class SwitchTests
             form.CheckBox2.Checked = False
             Timer1Refresh(form)
             Assert.Equal("On ", form.outStat2.Text)
-            Assert.Equal(2, dialogs.Shown.Count)
+            Assert.Equal(3, dialogs.Shown.Count)
         End Sub)
     End Sub
 
@@ -97,6 +98,10 @@ Public Class SwitchTests
             Click(form.PictureBox5)
             Assert.True(dialogs.AllAnswered)
             Assert.Equal("Off", form.outStat5.Text)
+            switch.HangUpOn = "on 6"
+            dialogs.Expect("Y")
+            Click(form.PictureBox6)
+            Assert.Contains("Unable to read from Lorrevia", form.MaintModeBox.Text)
         End Sub)
     End Sub
 
@@ -150,6 +155,12 @@ Public Class SwitchTests
                          {form.CheckBox1.Checked, form.CheckBox2.Checked, form.CheckBox3.Checked, form.CheckBox4.Checked,
                           form.CheckBox5.Checked, form.CheckBox6.Checked, form.CheckBox7.Checked, form.CheckBox8.Checked})
         End Sub)
+        switch.Stop()
+        OnUiThread(Sub()
+                       Dim form As Form1 = Open()
+                       form.FileExit.PerformClick()
+                   End Sub)
+        Assert.Equal("00100001", Saved("CheckBoxes"))
     End Sub
 
     ' Lets Timer1 tick soon and waits for its refresh.
