@@ -84,20 +84,20 @@ Partial Class Form1
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.PreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileMaintMode = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileReConnect = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileRunMode = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileRunModeLocal = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileRunModeRemote = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileExit = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PreferencesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PreferencesSetup = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrefSetupDefaults = New System.Windows.Forms.ToolStripMenuItem()
         Me.PreferenceShow = New System.Windows.Forms.ToolStripMenuItem()
         Me.OutletVerifyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SequencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PowerUpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SeqPwrUpSetup = New System.Windows.Forms.ToolStripMenuItem()
         Me.SeqPwrUpShow = New System.Windows.Forms.ToolStripMenuItem()
@@ -106,7 +106,7 @@ Partial Class Form1
         Me.SeqPwrDnSetup = New System.Windows.Forms.ToolStripMenuItem()
         Me.SeqPwrDnShow = New System.Windows.Forms.ToolStripMenuItem()
         Me.SeqPwrDnRun = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpContents = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label14 = New System.Windows.Forms.Label()
@@ -721,19 +721,19 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PreferencesToolStripMenuItem, Me.PreferencesToolStripMenuItem1, Me.HelpToolStripMenuItem, Me.HelpToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.PreferencesToolStripMenuItem, Me.SequencesToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(482, 24)
         Me.MenuStrip1.TabIndex = 55
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'PreferencesToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.PreferencesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMaintMode, Me.FileReConnect, Me.FileExit})
-        Me.PreferencesToolStripMenuItem.Name = "PreferencesToolStripMenuItem"
-        Me.PreferencesToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.PreferencesToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMaintMode, Me.FileRunMode, Me.FileExit})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'FileMaintMode
         '
@@ -741,12 +741,12 @@ Partial Class Form1
         Me.FileMaintMode.Size = New System.Drawing.Size(177, 22)
         Me.FileMaintMode.Text = "Maintenance Mode"
         '
-        'FileReConnect
+        'FileRunMode
         '
-        Me.FileReConnect.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileRunModeLocal, Me.FileRunModeRemote})
-        Me.FileReConnect.Name = "FileReConnect"
-        Me.FileReConnect.Size = New System.Drawing.Size(177, 22)
-        Me.FileReConnect.Text = "Run Mode"
+        Me.FileRunMode.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileRunModeLocal, Me.FileRunModeRemote})
+        Me.FileRunMode.Name = "FileRunMode"
+        Me.FileRunMode.Size = New System.Drawing.Size(177, 22)
+        Me.FileRunMode.Text = "Run Mode"
         '
         'FileRunModeLocal
         '
@@ -766,12 +766,12 @@ Partial Class Form1
         Me.FileExit.Size = New System.Drawing.Size(177, 22)
         Me.FileExit.Text = "Exit"
         '
-        'PreferencesToolStripMenuItem1
+        'PreferencesToolStripMenuItem
         '
-        Me.PreferencesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PreferencesSetup, Me.PreferenceShow, Me.OutletVerifyToolStripMenuItem})
-        Me.PreferencesToolStripMenuItem1.Name = "PreferencesToolStripMenuItem1"
-        Me.PreferencesToolStripMenuItem1.Size = New System.Drawing.Size(80, 20)
-        Me.PreferencesToolStripMenuItem1.Text = "Preferences"
+        Me.PreferencesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PreferencesSetup, Me.PreferenceShow, Me.OutletVerifyToolStripMenuItem})
+        Me.PreferencesToolStripMenuItem.Name = "PreferencesToolStripMenuItem"
+        Me.PreferencesToolStripMenuItem.Size = New System.Drawing.Size(80, 20)
+        Me.PreferencesToolStripMenuItem.Text = "Preferences"
         '
         'PreferencesSetup
         '
@@ -813,12 +813,12 @@ Partial Class Form1
         Me.NoToolStripMenuItem.Size = New System.Drawing.Size(92, 22)
         Me.NoToolStripMenuItem.Text = "No"
         '
-        'HelpToolStripMenuItem
+        'SequencesToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PowerUpToolStripMenuItem, Me.PowerDownToolStripMenuItem})
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(75, 20)
-        Me.HelpToolStripMenuItem.Text = "Sequences"
+        Me.SequencesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PowerUpToolStripMenuItem, Me.PowerDownToolStripMenuItem})
+        Me.SequencesToolStripMenuItem.Name = "SequencesToolStripMenuItem"
+        Me.SequencesToolStripMenuItem.Size = New System.Drawing.Size(75, 20)
+        Me.SequencesToolStripMenuItem.Text = "Sequences"
         '
         'PowerUpToolStripMenuItem
         '
@@ -870,12 +870,12 @@ Partial Class Form1
         Me.SeqPwrDnRun.Size = New System.Drawing.Size(150, 22)
         Me.SeqPwrDnRun.Text = "Run"
         '
-        'HelpToolStripMenuItem1
+        'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpContents, Me.HelpAbout})
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(44, 20)
-        Me.HelpToolStripMenuItem1.Text = "Help"
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpContents, Me.HelpAbout})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
         '
         'HelpContents
         '
@@ -1160,26 +1160,26 @@ Partial Class Form1
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents PreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileExit As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PreferencesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreferencesSetup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrefSetupDefaults As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SequencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PowerUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PowerDownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrUpSetup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrUpShow As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrDnSetup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrDnRun As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrUpRun As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreferenceShow As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeqPwrDnShow As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpContents As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileMaintMode As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FileReConnect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileRunMode As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileRunModeLocal As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileRunModeRemote As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label13 As System.Windows.Forms.Label

@@ -425,7 +425,7 @@ Public Class Form1
         End If
         Dim inStream(10024) As Byte
         If Not serverStream.DataAvailable Then                                                              'If there is no data in the serverstream then...
-            Threading.Thread.Sleep(btSleepTime)                                                             '! Seems like this amount of sleep can correct first time freeze up in FileReconnect local.
+            Threading.Thread.Sleep(btSleepTime)                                                             '! Seems like this amount of sleep can correct first time freeze up in Run Mode Local.
         End If
         If Not serverStream.CanRead And userNamecntr = 3 Then
             End
@@ -909,7 +909,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+    Private Sub SequencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SequencesToolStripMenuItem.Click
 
     End Sub
 
