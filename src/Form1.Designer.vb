@@ -78,7 +78,7 @@ Partial Class Form1
         Me.outStat5 = New System.Windows.Forms.TextBox()
         Me.outStat6 = New System.Windows.Forms.TextBox()
         Me.outStat7 = New System.Windows.Forms.TextBox()
-        Me.outstat8 = New System.Windows.Forms.TextBox()
+        Me.outStat8 = New System.Windows.Forms.TextBox()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
@@ -669,14 +669,14 @@ Partial Class Form1
         Me.outStat7.Size = New System.Drawing.Size(67, 20)
         Me.outStat7.TabIndex = 53
         '
-        'outstat8
+        'outStat8
         '
-        Me.outstat8.BackColor = System.Drawing.SystemColors.Info
-        Me.outstat8.Location = New System.Drawing.Point(264, 389)
-        Me.outstat8.Name = "outstat8"
-        Me.outstat8.ReadOnly = True
-        Me.outstat8.Size = New System.Drawing.Size(67, 20)
-        Me.outstat8.TabIndex = 54
+        Me.outStat8.BackColor = System.Drawing.SystemColors.Info
+        Me.outStat8.Location = New System.Drawing.Point(264, 389)
+        Me.outStat8.Name = "outStat8"
+        Me.outStat8.ReadOnly = True
+        Me.outStat8.Size = New System.Drawing.Size(67, 20)
+        Me.outStat8.TabIndex = 54
         '
         'CheckBox4
         '
@@ -1038,7 +1038,7 @@ Partial Class Form1
         Me.Controls.Add(Me.PwrUpLabel)
         Me.Controls.Add(Me.BaytName)
         Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.outstat8)
+        Me.Controls.Add(Me.outStat8)
         Me.Controls.Add(Me.outStat7)
         Me.Controls.Add(Me.outStat6)
         Me.Controls.Add(Me.outStat5)
@@ -1146,7 +1146,7 @@ Partial Class Form1
     Friend WithEvents outStat5 As System.Windows.Forms.TextBox
     Friend WithEvents outStat6 As System.Windows.Forms.TextBox
     Friend WithEvents outStat7 As System.Windows.Forms.TextBox
-    Friend WithEvents outstat8 As System.Windows.Forms.TextBox
+    Friend WithEvents outStat8 As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label

@@ -104,7 +104,7 @@ Public Class Form1
             logonSecurity()
         End While                                                                               'End of logon failure check.
         If btuserName = "admin" Or btuserName = Nothing Then
-            chkCOmmandStat(outConfirmInd)                                                       'Read the Command Confirmation status so outlet commands can answer its prompt.
+            chkCommandStat(outConfirmInd)                                                       'Read the Command Confirmation status so outlet commands can answer its prompt.
         End If
         sndData = "1"
         SendRequest(sndData)
@@ -225,7 +225,7 @@ Public Class Form1
         End If
     End Sub
 
-    Sub chkCOmmandStat(ByRef outConfirmInd)
+    Sub chkCommandStat(ByRef outConfirmInd)
         outEnabled = "Command Confirmation : enabled"
         outDisabled = "Command Confirmation : disabled"
         sndData = "3"                                                                           'Definition shows where command confirmation status can be changed
@@ -364,7 +364,6 @@ Public Class Form1
 
     Sub setCheckBoxState(ByRef ChkBoxState)                                                     'This gets called from Form1 load
         Dim charnum As String
-        Dim chkStr As String
         Dim h As Integer
         For h = 0 To 7
             charnum = ChkBoxState.substring(h, 1)
@@ -398,7 +397,7 @@ Public Class Form1
         MaintModeBox.Text = MaintModeBox.Text + Environment.NewLine + " >> " + mesg
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaintModeBox.TextChanged
+    Private Sub MaintModeBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaintModeBox.TextChanged
         MaintModeBox.Select(MaintModeBox.Text.Length, 0)
         MaintModeBox.ScrollToCaret()
     End Sub
@@ -533,8 +532,8 @@ Public Class Form1
             PictureBox7.Image = My.Resources.outletOff
         End If
         outDesc8.Text = OutletDesc(7)
-        outstat8.Text = OutletStat(7)
-        If outstat8.Text = "On " Then
+        outStat8.Text = OutletStat(7)
+        If outStat8.Text = "On " Then
             PictureBox8.Image = My.Resources.outletOn
         Else
             PictureBox8.Image = My.Resources.outletOff
@@ -621,7 +620,7 @@ Public Class Form1
     End Sub
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
         plugNum = "8"
-        plugStatus = outstat8.Text
+        plugStatus = outStat8.Text
         plugact = 1                                                                        'Set the General flag to positive as the default
         CheckOutLimits(plugNum, plugact)
         If plugact = 1 Then
